@@ -1,0 +1,3 @@
+Public Class Bookmarks
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmSource
+
+End Class
