@@ -1,6 +1,7 @@
 Imports Genealogy_Research_Professional.My
 
 Public Class MainWindowTests
+    Inherits ProgramTests
     Private Const Home As String = "http://www.dpbolvw.net/click-YOUR_PUBLISHER_ID-YOUR_AD_ID"
     Private Const Title As String = "ELDEZA - Genealogy Research Professional V/1.0.0.1"
 

@@ -2,35 +2,38 @@ Imports System.Windows.Forms
 Imports Genealogy_Research_Professional
 Imports Genealogy_Research_Professional.My
 
-Module Helpers
-    Private ReadOnly Folder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
+''' <summary>The tests run the program's own windows; each test closes them all when it ends.</summary>
+Public MustInherit Class ProgramTests
+    Implements IDisposable
 
-    ''' <summary>
-    ''' Starts the program's windows anew and shows the main window, as the program does. The
-    ''' settings go to a folder of the tests' own.
-    ''' </summary>
-    Function Start() As Form1
+    Protected Shared ReadOnly Folder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
+
+    ''' <summary>Shows the main window, as the program does. The settings go to a folder of the tests' own.</summary>
+    Protected Shared Function Start() As Form1
         Environment.SetEnvironmentVariable("XDG_DATA_HOME", Folder)
+        MyProject.Forms.Form1.Show()
+        Return MyProject.Forms.Form1
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
         With MyProject.Forms
             .Form1 = Nothing
             .Form2 = Nothing
             .frmSearch = Nothing
             .frmSource = Nothing
             .Bookmarks = Nothing
-            .Form1.Show()
-            Return .Form1
         End With
-    End Function
+    End Sub
 
     ''' <summary>Writes a page with this title and returns its file: address.</summary>
-    Function Page(title As String) As String
+    Protected Shared Function Page(title As String) As String
         Dim path = IO.Path.Combine(Folder, title & ".html")
         IO.File.WriteAllText(path, "<html><head><title>" & title & "</title></head><body>" & title & "</body></html>")
         Return New Uri(path).AbsoluteUri
     End Function
 
     ''' <summary>Clicks the button with this text on the next message box, once it is open.</summary>
-    Sub Answer(text As String)
+    Protected Shared Sub Answer(text As String)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
@@ -46,4 +49,4 @@ Module Helpers
             End Sub
         timer.Start()
     End Sub
-End Module
+End Class
