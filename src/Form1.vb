@@ -135,6 +135,8 @@ Public Class Form1
         ' The address is appended even if it is already present, so the same URL can be stored
         ' twice.
         My.Settings.Bookmarks.Add(WebBrowser1.Url.ToString)
+        ' Assigned, so that the change is saved: Mono saves the setting only when it is assigned.
+        My.Settings.Bookmarks = My.Settings.Bookmarks
         Bookmarks.ListBox1.Items.Clear()
         Dim strSingleString As [String]
         For Each strSingleString In My.Settings.Bookmarks
@@ -151,6 +153,7 @@ Public Class Form1
         Select Case intResponse
             Case Is = MsgBoxResult.Yes
                 Bookmarks.ListBox1.Items.Clear()
+                My.Settings.Bookmarks = New System.Collections.Specialized.StringCollection
             Case Is = MsgBoxResult.No
         End Select
     End Sub
