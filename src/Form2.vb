@@ -14,7 +14,7 @@ Public Class Form2
     Private Sub Form2_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         ' Overwrites the designer's "Version: " text when the form loads.
-        Label2.Text = "Version: / " & Application.ProductVersion
+        Label2.Text = "Version: " & Application.ProductVersion
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click

@@ -11,7 +11,7 @@ Public Class MainWindowTests
         main.Button11.PerformClick()
         Assert.False(main.Visible)
         Assert.True(MyProject.Forms.Form2.Visible)
-        Assert.Equal("Version: / 1.0.0.1", MyProject.Forms.Form2.Label2.Text)
+        Assert.Equal("Version: 1.0.0.1", MyProject.Forms.Form2.Label2.Text)
         MyProject.Forms.Form2.Button1.PerformClick()
         Assert.True(main.Visible)
     End Sub
