@@ -21,11 +21,11 @@ Public Class frmSearch
         Dim birthYear As String = txtBirth.Text.Trim()
         ' Only a value that is empty after trimming falls back to 1950. For example, "   " becomes
         ' "1950" and " 1880 " becomes "1880". Any other text, numeric or not, is passed through
-        ' unchanged.
+        ' unchanged but escaped.
         If birthYear = "" Then birthYear = "1950"
         ' The search runs in the main window's browser through Form1's default instance. The name
-        ' and place fields go into the query as typed, untrimmed, unlike the birth year.
-        Form1.WebBrowser1.Navigate("http://search.ancestry.com/cgi-bin/sse.dll?gl=ROOT_CATEGORY&rank=1&new=1&so=1&MSAV=0&msT=1&gss=ms_f-2_s&gsfn=" & txtFName.Text & "&gsln=" & txtLName.Text & "&mswpn__ftp=" & txtLocation.Text & "&msbdy=" & birthYear & "&uidh=x26")
+        ' and place fields go into the query escaped but untrimmed, unlike the birth year.
+        Form1.WebBrowser1.Navigate("http://search.ancestry.com/cgi-bin/sse.dll?gl=ROOT_CATEGORY&rank=1&new=1&so=1&MSAV=0&msT=1&gss=ms_f-2_s&gsfn=" & Uri.EscapeDataString(txtFName.Text) & "&gsln=" & Uri.EscapeDataString(txtLName.Text) & "&mswpn__ftp=" & Uri.EscapeDataString(txtLocation.Text) & "&msbdy=" & Uri.EscapeDataString(birthYear) & "&uidh=x26")
         ' Hiding rather than closing keeps this instance, so the typed entries are still there the
         ' next time the form is shown.
         Me.Hide()
