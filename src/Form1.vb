@@ -138,7 +138,7 @@ Public Class Form1
         ' Assigned, so that the change is saved: Mono saves the setting only when it is assigned.
         My.Settings.Bookmarks = My.Settings.Bookmarks
         Bookmarks.ListBox1.Items.Clear()
-        Dim strSingleString As [String]
+        Dim strSingleString As String
         For Each strSingleString In My.Settings.Bookmarks
 
             Bookmarks.ListBox1.Items.Add(strSingleString)
