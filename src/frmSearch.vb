@@ -1,5 +1,3 @@
-Imports Genealogy_Research_Professional.Form1
-
 ''' <summary>
 ''' Launcher form: every action navigates Form1's WebBrowser1 to a fixed address, or to a built
 ''' search query, and then hides this form.
